@@ -875,6 +875,12 @@ Public Class GUI
             If isLoaded = False Then                'Tests the isLoaded flag to see if the "EthClick at 192.168.0.5" page has loaded.
                 TimerTest.Stop()
                 TimerConnection.Stop()
+                TimerConnection.Interval = 1000
+                ' Auto refresh is off now, so the combo box, its label and Refresh say so too.
+                CbRefreshIntervals.SelectedIndex = 0
+                LblRefeshIntSetting.Text = "(OFF)"
+                BtnRefresh.Enabled = True
+                BtnRefresh.Text = "Refresh"
                 ConnectedOK = False
                 MessageBox.Show("Failed To Connect To PIC!" & Environment.NewLine & "-Is IP Address Correct?" & Environment.NewLine & "-Has The IP Address Been Entered With Numbers & Dots Only?" & Environment.NewLine & "-Does EthClick PIC Have Correct IP Settings Programmed Inside?" & Environment.NewLine & "-Are Network Settings Configured Correctly?" & Environment.NewLine & "-Is The Power Switched On? ;)", "Failure To Connect To EthClick PIC WebPage.", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' LoadDefault clears the connection, disables the controls and puts the default

@@ -99,6 +99,17 @@ Public Class BoardTests
         Assert.Equal("3 Second", Form.LblRefeshIntSetting.Text)
         Board.Command("adc 300")
         Assert.True(WaitFor(Function() Form.LblADCResult.Text = "300", 5))
+
+        ' A board lost under a 7 s refresh ends auto refresh; after reconnecting, Refresh works.
+        Choose(Form.CbRefreshIntervals, 3)
+        Board.Stop()
+        Assert.True(WaitFor(Function() Boxes.Contains("Failure To Connect To EthClick PIC WebPage."), 16))
+        Assert.Equal("(OFF)", Form.LblRefeshIntSetting.Text)
+        Assert.Equal(0, Form.CbRefreshIntervals.SelectedIndex)
+        StartBoard("192.168.0.5")
+        Assert.True(Connect())
+        Form.BtnRefresh.PerformClick()
+        Assert.True(Served(2))
     End Sub
 
     <Fact>
