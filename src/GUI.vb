@@ -810,12 +810,12 @@ Public Class GUI
     End Sub
 
     ''' <summary>
-    ''' HS True shows the Rx0 column and shifts Rx1 to Rx7 right by 27 px (for example 34 to 61, 337
-    ''' to 364). HS False hides Rx0 and restores the designer positions. The name row (y 16) and
-    ''' value row (y 31) must move together to stay aligned.
+    ''' ShowRx0 True shows the Rx0 column and shifts Rx1 to Rx7 right by 27 px (for example 34 to
+    ''' 61, 337 to 364). ShowRx0 False hides Rx0 and restores the designer positions. The name row
+    ''' (y 16) and value row (y 31) must move together to stay aligned.
     ''' </summary>
-    Private Sub PushbuttonDisplay(ByVal HS As Boolean)
-        If HS = True Then               ' Expand the X position of the label text so they line up with the state value below
+    Private Sub PushbuttonDisplay(ByVal ShowRx0 As Boolean)
+        If ShowRx0 = True Then          ' Expand the X position of the label text so they line up with the state value below
 
             LblPBRx0.Location = New System.Drawing.Point(10, 16)   'Push Button Rx0 Label
             LblPBIORx0.Location = New System.Drawing.Point(10, 31)   'Push Button Rx0 Value
@@ -839,7 +839,7 @@ Public Class GUI
             LblPBRx7.Location = New System.Drawing.Point(364, 16)   'Push Button Rx7 Label
             LblPBIORx7.Location = New System.Drawing.Point(364, 31)   'Push Button Rx7 Value
 
-        ElseIf HS = False Then
+        ElseIf ShowRx0 = False Then
             LblPBRx0.Enabled = False
             LblPBIORx0.Enabled = False
             LblPBRx0.Visible = False
