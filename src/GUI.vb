@@ -24,7 +24,7 @@ Public Class GUI
     ''' <summary>
     ''' Cycles from 1 to 9 in TimerConnection_Tick, and every interval change resets it to 1.
     ''' </summary>
-    Private TimerInterval As Integer = 1
+    Private RefreshCount As Integer = 1
     ''' <summary>
     ''' Counts TimerTest ticks from 0 to 5. Each navigation resets it to 0, so the initial 5 matters
     ''' only before the first one.
@@ -102,7 +102,7 @@ Public Class GUI
                 BtnRefresh.Text = "Refresh"
                 TimerConnection.Stop()
                 TimerConnection.Interval = 1000
-                TimerInterval = 1
+                RefreshCount = 1
                 LblRefeshIntSetting.Text = "(OFF)"
             Case 1
                 If ConnectedOK = True Then
@@ -110,7 +110,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh Set"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 3000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     TimerConnection.Start()
                     LblRefeshIntSetting.Text = "3 Second"
                 ElseIf ConnectedOK = False Then
@@ -118,7 +118,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 1000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     LblRefeshIntSetting.Text = "(OFF)"
                     ' Setting SelectedIndex in code does not raise SelectionChangeCommitted, so
                     ' this reset does not re-enter the handler. That is why the timer state is set
@@ -131,7 +131,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh Set"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 5000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     TimerConnection.Start()
                     LblRefeshIntSetting.Text = "5 Seconds"
                 ElseIf ConnectedOK = False Then
@@ -139,7 +139,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 1000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     LblRefeshIntSetting.Text = "(OFF)"
                     CbRefreshIntervals.SelectedIndex = 0
                 End If
@@ -149,7 +149,7 @@ Public Class GUI
                     BtnRefresh.Enabled = False
                     TimerConnection.Stop()
                     TimerConnection.Interval = 7000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     TimerConnection.Start()
                     LblRefeshIntSetting.Text = "7 Seconds"
                 ElseIf ConnectedOK = False Then
@@ -157,7 +157,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 1000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     LblRefeshIntSetting.Text = "(OFF)"
                     CbRefreshIntervals.SelectedIndex = 0
                 End If
@@ -167,7 +167,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh Set"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 10000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     TimerConnection.Start()
                     LblRefeshIntSetting.Text = "10 Seconds"
                 ElseIf ConnectedOK = False Then
@@ -175,7 +175,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 1000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     LblRefeshIntSetting.Text = "(OFF)"
                     CbRefreshIntervals.SelectedIndex = 0
                 End If
@@ -185,7 +185,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh Set"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 15000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     TimerConnection.Start()
                     LblRefeshIntSetting.Text = "15 Seconds"
                 ElseIf ConnectedOK = False Then
@@ -193,7 +193,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 1000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     LblRefeshIntSetting.Text = "(OFF)"
                     CbRefreshIntervals.SelectedIndex = 0
                 End If
@@ -203,7 +203,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh Set"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 20000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     TimerConnection.Start()
                     LblRefeshIntSetting.Text = "20 Seconds"
                 ElseIf ConnectedOK = False Then
@@ -211,7 +211,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 1000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     LblRefeshIntSetting.Text = "(OFF)"
                     CbRefreshIntervals.SelectedIndex = 0
                 End If
@@ -221,7 +221,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh Set"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 30000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     TimerConnection.Start()
                     LblRefeshIntSetting.Text = "30 Seconds"
                 ElseIf ConnectedOK = False Then
@@ -229,7 +229,7 @@ Public Class GUI
                     BtnRefresh.Text = "Refresh"
                     TimerConnection.Stop()
                     TimerConnection.Interval = 1000
-                    TimerInterval = 1
+                    RefreshCount = 1
                     LblRefeshIntSetting.Text = "(OFF)"
                     CbRefreshIntervals.SelectedIndex = 0
                 End If
@@ -689,18 +689,18 @@ Public Class GUI
     'Refresh Timer Loop Start
     Private Sub TimerConnection_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerConnection.Tick
         If ConnectedOK = True Then
-            ' TimerInterval is reset to 1 on reaching 10, so it stays within 1 to 9 and this test
+            ' RefreshCount is reset to 1 on reaching 10, so it stays within 1 to 9 and this test
             ' always passes. Every tick therefore sends a status request; for example, 9 becomes
             ' 10 and is set straight back to 1.
-            If TimerInterval < 10 Then
+            If RefreshCount < 10 Then
                 WebBrowser1.Navigate("http://" & TxtBxIPAddress.Text.Trim & "/s") 'Go to the page to get the state of the data.
                 TimerTest.Stop()     'As we have navigated to the page stop the timertest timer.  This fires off every second to test load.
                 TestTimeInt = 0      ' reset the timertest counter back to 0 before starting the timer running.
                 isLoaded = False     ' set that we have NOT loaded the page yet.
                 TimerTest.Start()    'Restart the timertest timer ticking every second to test if the URL has loaded.
-                TimerInterval = TimerInterval + 1
-                If TimerInterval = 10 Then
-                    TimerInterval = 1
+                RefreshCount = RefreshCount + 1
+                If RefreshCount = 10 Then
+                    RefreshCount = 1
                 End If
             End If
         ElseIf ConnectedOK = False Then
