@@ -770,14 +770,13 @@ Public Class GUI
         For i As Integer = 0 To 7  'for each 8 bits of the byte (Byte = 8 bits)
             ' VB applies the shift before And, so this reads (PBState >> i) And 1, and bit i of
             ' the byte becomes button Rx i. A ButtonRes text of "5" (binary 0000 0101) shows Rx0
-            ' and Rx2 as ON and the rest as OFF. Since i never exceeds 7, the Mod 8 leaves i
-            ' unchanged.
-            PBStateArray(i) = CBool(PBState >> (i Mod 8) And 1)   'Put its Boolean value on the Pushbutton array
+            ' and Rx2 as ON and the rest as OFF.
+            PBStateArray(i) = CBool(PBState >> i And 1)   'Put its Boolean value on the Pushbutton array
         Next
         'for the LEDs String, translate into the byte LEDstate for enumeration of the LEDStateArray, a bit array of booleans.
         Dim LEDstate As Byte = Byte.Parse(LEDStateString)
         For i As Integer = 0 To 7  'for each 8 bits of the byte (Byte = 8 bits)
-            LEDStateArray(i) = CBool(LEDstate >> (i Mod 8) And 1)   'Put its Boolean value on the LED array.
+            LEDStateArray(i) = CBool(LEDstate >> i And 1)   'Put its Boolean value on the LED array.
         Next
         'Having loaded values to the arrays they are now ready for processing in the updateall sub
         'which will make any changes needed for the GUI LEDs and Pushbuttons.
